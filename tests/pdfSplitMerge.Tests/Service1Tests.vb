@@ -28,9 +28,6 @@ Public Class Service1Tests
 
     Private ReadOnly client As New Service1
 
-    Public Sub New(ByVal fixture As LicenseServerFixture)
-    End Sub
-
     <Fact>
     Public Sub BlockingCallsReadEachKindOfAnswer()
         Assert.Contains("ActivateProduct", client.ActivateProduct("Ann", "Lee", "ann@example.org", "MC-1", 7, "PC-1"))
