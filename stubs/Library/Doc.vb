@@ -59,7 +59,7 @@ Namespace WebSupergoo.ABCpdf7
         End Sub
 
         Public Sub Append(ByVal other As Doc)
-            For Each otherPage In other.pages.ToArray()
+            For Each otherPage In other.pages
                 AddPage(otherPage)
             Next
         End Sub
