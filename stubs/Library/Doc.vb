@@ -77,6 +77,22 @@ Namespace WebSupergoo.ABCpdf7
         End Sub
 
         Public Sub Save(ByVal path As String)
+            If pages.Count = 0 Then
+                ' PDFsharp refuses to save a document without pages, so a Doc that holds none is
+                ' written here: a catalog, a Pages node with no kids, and the cross-reference
+                ' table giving each object's byte offset (every line ends with one LF).
+                Dim header = "%PDF-1.4"
+                Dim catalog = "1 0 obj << /Type /Catalog /Pages 2 0 R >> endobj"
+                Dim pageTree = "2 0 obj << /Type /Pages /Kids [] /Count 0 >> endobj"
+                Dim catalogAt = header.Length + 1
+                Dim pageTreeAt = catalogAt + catalog.Length + 1
+                System.IO.File.WriteAllText(path, String.Join(vbLf, {header, catalog, pageTree,
+                    "xref", "0 3", "0000000000 65535 f ",
+                    catalogAt.ToString("D10") + " 00000 n ", pageTreeAt.ToString("D10") + " 00000 n ",
+                    "trailer << /Size 3 /Root 1 0 R >>",
+                    "startxref", CStr(pageTreeAt + pageTree.Length + 1), "%%EOF", ""}))
+                Return
+            End If
             Using output As New PdfDocument
                 For Each sourcePage In pages
                     output.AddPage(sourcePage)

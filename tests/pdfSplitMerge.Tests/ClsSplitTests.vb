@@ -43,6 +43,17 @@ Public Class ClsSplitTests
     End Sub
 
     <Fact>
+    Public Sub SplitAndMergeReportsARangeEndThatIsNoNumberAndGoesOn()
+        Dim source = MakePdf(folder, "source.pdf", 1, 10)
+
+        Dim output = Captured(folder, Sub() split.splitAndMerge("3-x;2", source, folder, "name"))
+
+        Assert.StartsWith("Input Error in page number" + Environment.NewLine, output)
+        Assert.Empty(PagesOf(Path.Combine(folder, "name_0.pdf")))
+        Assert.Equal({2}, PagesOf(Path.Combine(folder, "name_1.pdf")))
+    End Sub
+
+    <Fact>
     Public Sub MergeSkipsUnreadableAndEmptyEntries()
         Dim first = MakePdf(folder, "first.pdf", 1, 2)
         Dim second = MakePdf(folder, "second.pdf", 3, 3)
