@@ -209,9 +209,9 @@ Public Class clsSplit
             outDoc.Append(splitToSingle(inPdf, iloopctr))
             If temp2 = PageN Then
                 splitCounter = splitCounter + 1
-                ' Chunk numbers start at 1. Doubled backslashes are collapsed for the case where
-                ' the path already ends with one.
-                pdfDestPath = Replace(PDFDestinationPath + "\" + DestPDFFileName + "_" + CStr(splitCounter) + ".pdf", "\\", "\")
+                ' Chunk numbers start at 1. A trailing backslash on the path is dropped so that
+                ' path and name are joined by one; a leading "\\" of a network share stays.
+                pdfDestPath = PDFDestinationPath.TrimEnd("\"c) + "\" + DestPDFFileName + "_" + CStr(splitCounter) + ".pdf"
                 'Only File Name
                 splitNFileNames(splitCounter - 1) = DestPDFFileName + "_" + CStr(splitCounter) + ".pdf"
                 'Only File Path
@@ -224,7 +224,7 @@ Public Class clsSplit
         Next
         'save the remaining pages when the page count is not a multiple of N
         If temp2 <> 0 Then
-            pdfDestPath = Replace(PDFDestinationPath + "\" + DestPDFFileName + "_" + CStr(splitCounter + 1) + ".pdf", "\\", "\")
+            pdfDestPath = PDFDestinationPath.TrimEnd("\"c) + "\" + DestPDFFileName + "_" + CStr(splitCounter + 1) + ".pdf"
             'Only File Name
             splitNFileNames(splitCounter) = DestPDFFileName + "_" + CStr(splitCounter + 1) + ".pdf"
             'Only File Path
@@ -367,7 +367,7 @@ Public Class clsSplit
                 End If
             Next
             ' Group numbers start at 0 here, so the first output is name_0.pdf.
-            destPDFFile = Replace(desPDFFilePath + "\" + destPDFFileName + "_" + CStr(iloopctr) + ".pdf", "\\", "\")
+            destPDFFile = desPDFFilePath.TrimEnd("\"c) + "\" + destPDFFileName + "_" + CStr(iloopctr) + ".pdf"
             mergeFiles(splitFiles, destPDFFile)
             Dim fso As Object
             fso = CreateObject("Scripting.FileSystemObject")

@@ -18,6 +18,20 @@ Public Class ClsSplitTests
     End Sub
 
     <Fact>
+    Public Sub DestinationsOnANetworkShareKeepTheirLeadingDoubleBackslash()
+        Dim source = MakePdf(folder, "source.pdf", 1, 2)
+        ' "\\tmp\xyz", which Mono maps back to the folder "/tmp/xyz"
+        Dim share = "\" + folder.Replace("/", "\")
+
+        split.splitByNPages(source, share, "name", 0)
+        Captured(folder, Sub() split.splitAndMerge("2", source, share + "\", "group"))
+
+        Assert.Equal(share + "\name_1.pdf", splitNFilePath(0))
+        Assert.Equal(share + "\group_0.pdf", splitFilePath(0))
+        Assert.Equal({2}, PagesOf(Path.Combine(folder, "group_0.pdf")))
+    End Sub
+
+    <Fact>
     Public Sub SplitAndMergeTakesReverseOddAndEvenRanges()
         Dim source = MakePdf(folder, "source.pdf", 1, 10)
 
