@@ -122,6 +122,10 @@ Public Class clsSplit
             End If
         Next
         outPdf.Save(PDFDestinationFile)
+        outPdf.Clear()
+        inPdf.Clear()
+        outPdf = Nothing
+        inPdf = Nothing
     End Sub
 
     Private Sub oddSplit(ByVal PDFSourceFile As String, ByVal PDFDestinationFile As String, ByVal firstPage As Integer, ByVal lastPage As Integer)
