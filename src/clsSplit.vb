@@ -311,9 +311,11 @@ Public Class clsSplit
 
                 'Check the range specified is valid and document has enough no of pages
                 If firstPageNo = "" Then
+                    CurrFile.Clear()
                     Exit Sub
                 ElseIf firstPageNo > CurrFile.PageCount Then
                     Console.WriteLine("Page range greater than number of pages in the document")
+                    CurrFile.Clear()
                     Exit Sub
                 End If
 
@@ -390,6 +392,7 @@ Public Class clsSplit
             Erase splitFiles
 
         Next
+        CurrFile.Clear()
         Console.WriteLine("File processing completed successfully.")
     End Sub
 
