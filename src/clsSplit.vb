@@ -43,7 +43,6 @@ Public Class clsSplit
         inPdf.Read(PDFSourceFile)
 
         ' output document
-        Dim outTemp As New WebSupergoo.ABCpdf7.Doc
         Dim iloopctr As Integer
         Dim pageCount As Integer
 
@@ -78,11 +77,9 @@ Public Class clsSplit
 
 
         pageCount = inPdf.PageCount
-        Dim bookMarkCounter As Integer
         Dim outPdf As New WebSupergoo.ABCpdf7.Doc
         outPdf.MediaBox.String = inPdf.MediaBox.String
         outPdf.Rect.String = inPdf.MediaBox.String
-        bookMarkCounter = pageCount
         If lastPage > pageCount Then
             Console.WriteLine("Page range greater than number of pages in the document")
             Exit Sub
@@ -174,10 +171,6 @@ Public Class clsSplit
         Dim outPdf As New WebSupergoo.ABCpdf7.Doc
         outPdf.MediaBox.String = inPdf.MediaBox.String
         outPdf.Rect.String = inPdf.MediaBox.String
-        Dim height As Long
-        Dim width As Long
-        height = inPdf.MediaBox.Height
-        width = inPdf.MediaBox.Width
         For iloopctr = 1 To pageCount
             If iloopctr = PageNo Then
                 outPdf.Append(splitToSingle(inPdf, iloopctr))
@@ -245,10 +238,8 @@ Public Class clsSplit
 
     Private Sub mergeFiles(ByVal PDFSourceFiles() As String, ByVal PDFDestinationFile As String)
         Dim currPDF As New WebSupergoo.ABCpdf7.Doc
-        Dim fso
         Dim i As Integer
         Dim tempDoc As New WebSupergoo.ABCpdf7.Doc
-        fso = CreateObject("Scripting.FileSystemObject")
         For i = 0 To PDFSourceFiles.GetUpperBound(0)
             If PDFSourceFiles(i) <> "" Then
                 ' A file that cannot be read or appended is skipped without a message, so the
