@@ -194,17 +194,16 @@ Public Class clsSplit
         Dim pageCount As Integer
         Dim splitCounter As Integer
         Dim pdfDestPath As String
-        Dim temp2 As Integer
+        Dim pagesInChunk As Integer
         pageCount = inPdf.PageCount
         Dim outDoc As New WebSupergoo.ABCpdf7.Doc
         splitCounter = 0
-        ' temp2 counts pages in the current chunk. With 10 pages and N=4 the files are _1 (pages
-        ' 1-4), _2 (5-8) and _3 (9-10). If N is zero or less, temp2 never matches, so every page
-        ' goes into _1.
+        ' With 10 pages and N=4 the files are _1 (pages 1-4), _2 (5-8) and _3 (9-10). If N is zero
+        ' or less, pagesInChunk never matches, so every page goes into _1.
         For iloopctr = 1 To pageCount
-            temp2 = temp2 + 1
+            pagesInChunk = pagesInChunk + 1
             outDoc.Append(splitToSingle(inPdf, iloopctr))
-            If temp2 = PageN Then
+            If pagesInChunk = PageN Then
                 splitCounter = splitCounter + 1
                 ' Chunk numbers start at 1. A trailing backslash on the path is dropped so that
                 ' path and name are joined by one; a leading "\\" of a network share stays.
@@ -216,11 +215,11 @@ Public Class clsSplit
                 outDoc.Save(pdfDestPath)
                 ' Empties the chunk so the next one starts from page zero.
                 outDoc.Clear()
-                temp2 = 0
+                pagesInChunk = 0
             End If
         Next
         'save the remaining pages when the page count is not a multiple of N
-        If temp2 <> 0 Then
+        If pagesInChunk <> 0 Then
             pdfDestPath = PDFDestinationPath.TrimEnd("\"c) + "\" + DestPDFFileName + "_" + CStr(splitCounter + 1) + ".pdf"
             'Only File Name
             splitNFileNames(splitCounter) = DestPDFFileName + "_" + CStr(splitCounter + 1) + ".pdf"
